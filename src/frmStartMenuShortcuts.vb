@@ -1,0 +1,153 @@
+Imports System.IO
+
+Public Class frmStartMenuShortcuts
+
+    ''' <summary>
+    ''' Writes an internet shortcut file named after Title into the current user's Start Menu
+    ''' folder. The title becomes the file name, so it must not hold characters that are invalid in
+    ''' a path, such as "\" or ":". For example, "Adoption.com" gives "Adoption.com.url".
+    ''' File.CreateText truncates an existing file, so clicking the same button again replaces the
+    ''' shortcut rather than adding a duplicate.
+    ''' </summary>
+    Sub CreateShortcut(ByVal Title As String, ByVal URL As String)
+        Dim objWriter As StreamWriter
+        Dim StartMenuPath As String = Environment.GetFolderPath(Environment.SpecialFolder.StartMenu)
+
+        ' Current default location - C:\Documents and Settings\UserName\Start Menu
+        objWriter = File.CreateText(StartMenuPath & "\" & Title & ".url")
+        ' The URL key is read from the [InternetShortcut] section, so the header must be written
+        ' before it.
+        objWriter.WriteLine("[InternetShortcut]")
+        objWriter.WriteLine("URL=" & URL)
+        ' Closing flushes the buffered text; until then the file may be empty and stay open.
+        objWriter.Close()
+    End Sub
+
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' btnOK is the form's AcceptButton, so pressing Enter also raises this Click and closes the
+    ''' window.
+    ''' </summary>
+    Private Sub btnOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' btnCancel is the form's CancelButton, so Escape lands here too. Calling Close also covers
+    ''' the case where the form was shown without ShowDialog, where DialogResult alone would not
+    ''' close it.
+    ''' </summary>
+    Private Sub btnCancel_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
+        ' The browser is started from a fixed executable path, with the site address passed as its
+        ' argument.
+        Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.shortcutmaker.example")
+    End Sub
+
+    Private Sub AboutKidsMivoBexNFLEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNFLEditionToolStripMenuItem.Click
+        ' Show opens the about box modeless, so this window stays usable while it is open.
+        AboutBox1.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Each picture button only passes a display title and an address to CreateShortcut; the title
+    ''' also decides which existing shortcut a later click overwrites.
+    ''' </summary>
+    Private Sub btnAmericanAdoptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmericanAdoptions.Click
+        CreateShortcut("American Adoptions", "http://www.americanadoptions.com")
+    End Sub
+
+    Private Sub btnAdoptionNetwork_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdoptionNetwork.Click
+        CreateShortcut("Adoption Network", "http://www.adoptionnetwork.com")
+    End Sub
+
+    Private Sub btnBethany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBethany.Click
+        CreateShortcut("Bethany", "http://www.bethany.org")
+    End Sub
+
+    Private Sub btnAdoptioncom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdoptioncom.Click
+        CreateShortcut("Adoption.com", "http://www.adoption.com/")
+    End Sub
+
+    Private Sub btnAdoptingorg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdoptingorg.Click
+        CreateShortcut("Adopting.org", "http://www.adopting.org/")
+    End Sub
+
+    Private Sub btnAdoptUSKids_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdoptUSKids.Click
+        CreateShortcut("Adopt US Kids", "http://www.adoptuskids.org/")
+    End Sub
+    Private Sub btnChildWelfaregov_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChildWelfaregov.Click
+        CreateShortcut("Child Welfare.gov", "http://www.childwelfare.gov/adoption/index.cfm")
+    End Sub
+
+    Private Sub btnAdoptionorg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdoptionorg.Click
+        CreateShortcut("Adoption.org", "http://www.adoption.org/")
+    End Sub
+
+    Private Sub btneMedlinePlusAdoption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btneMedlinePlusAdoption.Click
+        CreateShortcut("MedlinePlus Adoption", "http://www.nlm.nih.gov/medlineplus/adoption.html")
+    End Sub
+
+    Private Sub btnNationalAdoptionCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNationalAdoptionCenter.Click
+        CreateShortcut("National Adoption Center - adopt.org", "http://www.adopt.org/")
+    End Sub
+
+    Private Sub btnadoptionaboutcom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnadoptionaboutcom.Click
+        CreateShortcut("adoption.about.com", "http://adoption.about.com/")
+    End Sub
+    Private Sub btnLittleAngelAdoptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLittleAngelAdoptions.Click
+        CreateShortcut("Little Angel Adoptions", "http://www.LittleAngelAdoptions.com")
+    End Sub
+    Private Sub btnKidsaveorg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKidsaveorg.Click
+        CreateShortcut("Kidsave.org", "http://www.Kidsave.org")
+    End Sub
+    Private Sub btnTheAdoptionGuide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTheAdoptionGuide.Click
+        CreateShortcut("The Adoption Guide", "http://www.theadoptionguide.com/")
+    End Sub
+    Private Sub btnUSCitizenshipAdoption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUSCitizenshipAdoption.Click
+        ' The whole query string belongs to the address and is written unchanged into the URL
+        ' line.
+        CreateShortcut("US Citizenship - Adoption", "http://www.uscis.gov/portal/site/uscis/menuitem.eb1d4c2a3e5b9ac89243c6a7543f6d1a/?vgnextoid=063807b03d92b010VgnVCM10000045f3d6a1RCRD&vgnextchannel=063807b03d92b010VgnVCM10000045f3d6a1RCRD")
+    End Sub
+    Private Sub btnTravelstategov_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTravelstategov.Click
+        CreateShortcut("Travel State.gov", "http://travel.state.gov/family/family_1732.html")
+    End Sub
+    Private Sub btninternationaladoptioncom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btninternationaladoptioncom.Click
+        CreateShortcut("international adoption.com", "http://international.adoption.com/")
+    End Sub
+    Private Sub btnRainbowKids_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRainbowKids.Click
+        CreateShortcut("Rainbow Kids", "http://www.rainbowkids.com/")
+    End Sub
+    Private Sub btnPreciousorg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreciousorg.Click
+        CreateShortcut("Precious.org", "http://www.precious.org/")
+    End Sub
+    Private Sub btnLittleMiraclesorg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLittleMiraclesorg.Click
+        CreateShortcut("Little Miracles.org", "http://www.littlemiracles.org/")
+    End Sub
+    Private Sub btnChildrensHope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChildrensHope.Click
+        CreateShortcut("Childrens Hope", "http://www.childrenshope.com/")
+    End Sub
+    Private Sub btnHoltInternational_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHoltInternational.Click
+        CreateShortcut("Holt International", "http://www.holtinternational.org")
+    End Sub
+    Private Sub btnAdoptiveFamilies_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdoptiveFamilies.Click
+        CreateShortcut("Adoptive Families", "http://www.adoptivefamilies.com")
+    End Sub
+    Private Sub btnHeartGallery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHeartGallery.Click
+        CreateShortcut("Heart Gallery", "http://www.heartgalleryofamerica.org/")
+    End Sub
+End Class
