@@ -1,0 +1,92 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports NUnit.Framework
+Imports KidsMivoBexAdoptionEdition.My
+
+Public Class ProgramTests
+    <TearDown>
+    Public Sub CloseWindows()
+        CloseAll()
+    End Sub
+
+    <Test>
+    Public Sub SplashScreenShowsTheNameThenOpensForm1AndHidesItself()
+        Dim splash As SplashScreen1 = MyProject.Forms.SplashScreen1
+        splash.Show()
+        Assert.That(splash.lblTitle.Text, [Is].EqualTo("Kids MivoBex Adoption Edition"))
+        Assert.That(WaitFor(Function() Not splash.Visible), "the splash screen stays up")
+        Assert.That(MyProject.Forms.Form1.Visible, [Is].True)
+        Assert.That(splash.IsDisposed, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub EveryWayOutOfForm1ClosesTheSplashScreen()
+        Dim ways As New Dictionary(Of String, Action(Of Form1)) From {
+            {"OK", Sub(f) f.btnOK.PerformClick()},
+            {"Cancel", Sub(f) f.btnCancel.PerformClick()},
+            {"File > Close", Sub(f) f.CloseToolStripMenuItem.PerformClick()},
+            {"title bar", Sub(f) f.Close()}}
+        For Each way In ways
+            Dim main As Form1 = Start()
+            Dim splash As SplashScreen1 = MyProject.Forms.SplashScreen1
+            way.Value.Invoke(main)
+            Assert.That(main.IsDisposed, way.Key)
+            Assert.That(splash.IsDisposed, way.Key)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub HelpAboutShowsNameAndVersionAndOKClosesIt()
+        Dim main As Form1 = Start()
+        main.AboutKidsMivoBexNFLEditionToolStripMenuItem.PerformClick()
+        Dim about As AboutBox1 = MyProject.Forms.AboutBox1
+        Assert.That(about.Visible, [Is].True)
+        Assert.That(about.lblProductName.Text, [Is].EqualTo("Kids MivoBex Adoption Edition"))
+        Assert.That(about.lblVersion.Text, Does.Contain(GetType(Form1).Assembly.GetName().Version.ToString()))
+        about.btnOK.PerformClick()
+        Assert.That(about.IsDisposed, [Is].True)
+        Assert.That(main.Visible, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub WebsiteMenuStartsTheBrowserWithEachWindowsAddress()
+        Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "IExplore.log")
+        Dim existed As Boolean = File.Exists(log)
+        Dim before As String = If(existed, File.ReadAllText(log), "")
+        Try
+            Dim main As Form1 = Start()
+            main.KidsMivoBexWebsiteToolStripMenuItem.PerformClick()
+            main.btnDesktopBackground.PerformClick()
+            MyProject.Forms.frmDesktopBackground.KidsMivoBexWebsiteToolStripMenuItem.PerformClick()
+            Dim added As Func(Of String()) = Function() If(File.Exists(log), File.ReadAllText(log), before).Substring(before.Length).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            WaitFor(Function() added().Length >= 2)
+            Assert.That(added(), [Is].EquivalentTo({"http://www.product-site.example", "http://www.wallpaper-corner.example"}))
+        Finally
+            If existed Then File.WriteAllText(log, before) Else File.Delete(log)
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub CloseOKAndCancelCloseAPictureWindowAndLeaveForm1Open()
+        Dim main As Form1 = Start()
+        Dim windows As New Dictionary(Of Button, Func(Of Form)) From {
+            {main.btnDesktopBackground, Function() MyProject.Forms.frmDesktopBackground},
+            {main.btnDesktopShortcuts, Function() MyProject.Forms.frmDesktopShortcuts},
+            {main.btnStartMenu, Function() MyProject.Forms.frmStartMenuShortcuts},
+            {main.btnFavoritesMenu, Function() MyProject.Forms.frmFavoritesShortcuts}}
+        Dim ways As New Dictionary(Of String, Action(Of Form)) From {
+            {"File > Close", Sub(f) CType(CType(f.Controls("MenuStrip1"), MenuStrip).Items("FileToolStripMenuItem"), ToolStripMenuItem).DropDownItems("CloseToolStripMenuItem").PerformClick()},
+            {"OK", Sub(f) CType(f.Controls.Find("btnOK", True)(0), Button).PerformClick()},
+            {"Cancel", Sub(f) CType(f.Controls.Find("btnCancel", True)(0), Button).PerformClick()}}
+        For Each window In windows
+            For Each way In ways
+                window.Key.PerformClick()
+                Dim picture As Form = window.Value.Invoke()
+                Assert.That(picture.Visible, [Is].True)
+                way.Value.Invoke(picture)
+                Assert.That(picture.IsDisposed, [Is].True, picture.Name & ": " & way.Key)
+                Assert.That(main.Visible, [Is].True)
+            Next
+        Next
+    End Sub
+End Class
