@@ -13,9 +13,13 @@ Public Class Form1
     Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
         Dim sProcess As String
         sProcess = "C:\Program Files\Internet Explorer\IExplore.exe"
-        ' The browser path is fixed; Process.Start throws Win32Exception if no executable exists
-        ' there.
-        System.Diagnostics.Process.Start(sProcess, "http://www.product-site.example")
+        ' The browser path is fixed; where no executable exists there, the default browser opens
+        ' the address.
+        Try
+            System.Diagnostics.Process.Start(sProcess, "http://www.product-site.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("http://www.product-site.example")
+        End Try
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click

@@ -49,9 +49,13 @@ Public Class frmDesktopBackground
   End Sub
 
   Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
-    ' The browser is started by its full executable path. If that file is absent, Process.Start
-    ' throws and nothing here catches it.
-    Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.wallpaper-corner.example")
+    ' The browser is started by its full executable path. If that file is absent, the default
+    ' browser opens the address.
+    Try
+      Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.wallpaper-corner.example")
+    Catch ex As System.ComponentModel.Win32Exception
+      Process.Start("http://www.wallpaper-corner.example")
+    End Try
   End Sub
 
   Private Sub btn2baby_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

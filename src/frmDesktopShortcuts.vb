@@ -40,8 +40,12 @@ Public Class frmDesktopShortcuts
         Me.Close()
     End Sub
     Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
-        ' Always starts Internet Explorer from this fixed path, not the user's default browser.
-        System.Diagnostics.Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.homepage.example")
+        ' Starts Internet Explorer from this fixed path, or the default browser where it is missing.
+        Try
+            System.Diagnostics.Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.homepage.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("http://www.homepage.example")
+        End Try
     End Sub
 
     Private Sub AboutKidsMivoBexNFLEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNFLEditionToolStripMenuItem.Click

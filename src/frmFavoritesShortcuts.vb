@@ -34,9 +34,13 @@ Public Class frmFavoritesShortcuts
     End Sub
 
     Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
-        ' Launches Internet Explorer from a fixed install path instead of the default browser, so
-        ' it depends on that file existing.
-        Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.vendor-site.example")
+        ' Launches Internet Explorer from a fixed install path, and the default browser where that
+        ' file is missing.
+        Try
+            Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.vendor-site.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("http://www.vendor-site.example")
+        End Try
     End Sub
 
     Private Sub AboutKidsMivoBexNFLEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNFLEditionToolStripMenuItem.Click

@@ -54,8 +54,12 @@ Public Class frmStartMenuShortcuts
 
     Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
         ' The browser is started from a fixed executable path, with the site address passed as its
-        ' argument.
-        Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.shortcutmaker.example")
+        ' argument; where that file is missing, the default browser opens the address.
+        Try
+            Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.shortcutmaker.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("http://www.shortcutmaker.example")
+        End Try
     End Sub
 
     Private Sub AboutKidsMivoBexNFLEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNFLEditionToolStripMenuItem.Click

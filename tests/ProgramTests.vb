@@ -67,6 +67,43 @@ Public Class ProgramTests
     End Sub
 
     <Test>
+    Public Sub WebsiteMenuOpensTheDefaultBrowserWhereInternetExplorerIsMissing()
+        Dim browser As String = "/Program Files/Internet Explorer/IExplore.exe"
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim log As String = Path.Combine(folder, "opened.log")
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Dim addresses As String() = {"http://www.product-site.example", "http://www.wallpaper-corner.example",
+            "http://www.homepage.example", "http://www.shortcutmaker.example", "http://www.vendor-site.example"}
+        ' Mono opens an address by first running it as a program on PATH: a script of that name
+        ' in the folder stands in for the default browser.
+        For Each address In addresses
+            Dim opener As String = Path.Combine(folder, address.Replace("//", "/"))
+            Directory.CreateDirectory(Path.GetDirectoryName(opener))
+            File.WriteAllText(opener, "#!/bin/sh" & vbLf & "echo " & address & " >> " & log & vbLf)
+        Next
+        Process.Start("chmod", "-R 755 " & folder).WaitForExit()
+        File.Move(browser, browser & ".hidden")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & searchPath)
+        Try
+            Dim main As Form1 = Start()
+            For Each button In {main.btnDesktopBackground, main.btnDesktopShortcuts, main.btnStartMenu, main.btnFavoritesMenu}
+                button.PerformClick()
+            Next
+            For Each website In {main.KidsMivoBexWebsiteToolStripMenuItem, MyProject.Forms.frmDesktopBackground.KidsMivoBexWebsiteToolStripMenuItem,
+                    MyProject.Forms.frmDesktopShortcuts.KidsMivoBexWebsiteToolStripMenuItem, MyProject.Forms.frmStartMenuShortcuts.KidsMivoBexWebsiteToolStripMenuItem,
+                    MyProject.Forms.frmFavoritesShortcuts.KidsMivoBexWebsiteToolStripMenuItem}
+                website.PerformClick()
+            Next
+            WaitFor(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length >= addresses.Length)
+            Assert.That(File.ReadAllLines(log), [Is].EquivalentTo(addresses))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+            File.Move(browser & ".hidden", browser)
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub CloseOKAndCancelCloseAPictureWindowAndLeaveForm1Open()
         Dim main As Form1 = Start()
         Dim windows As New Dictionary(Of Button, Func(Of Form)) From {
