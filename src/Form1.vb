@@ -34,26 +34,26 @@ Public Class Form1
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesktopBackground.Click
+    Private Sub btnDesktopBackground_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesktopBackground.Click
         ' Show is modeless and uses the default form instance, so a second click reuses the open
         ' window.
         frmDesktopBackground.Show()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesktopShortcuts.Click
+    Private Sub btnDesktopShortcuts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesktopShortcuts.Click
         frmDesktopShortcuts.Show()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartMenu.Click
+    Private Sub btnStartMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartMenu.Click
         frmStartMenuShortcuts.Show()
     End Sub
 
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIEHomePage.Click
+    Private Sub btnIEHomePage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIEHomePage.Click
         frmIEHomePage.Show()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFavoritesMenu.Click
+    Private Sub btnFavoritesMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFavoritesMenu.Click
         frmFavoritesShortcuts.Show()
     End Sub
 
