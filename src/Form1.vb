@@ -6,7 +6,7 @@ Public Class Form1
         SplashScreen1.Close()
     End Sub
 
-    Private Sub AboutKidsMivoBexNFLEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNFLEditionToolStripMenuItem.Click
+    Private Sub AboutKidsMivoBexAdoptionEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Click
         AboutBox1.Show()
     End Sub
 

@@ -43,7 +43,7 @@ Public Class frmDesktopBackground
     Me.Close()
   End Sub
 
-  Private Sub AboutKidsMivoBexNFLEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNFLEditionToolStripMenuItem.Click
+  Private Sub AboutKidsMivoBexAdoptionEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Click
     ' Show is modeless, so this window stays usable while the About box is open.
     AboutBox1.Show()
   End Sub

@@ -27,7 +27,7 @@ Partial Class frmDesktopShortcuts
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.KidsMivoBexWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
@@ -89,16 +89,16 @@ Partial Class frmDesktopShortcuts
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutKidsMivoBexNFLEditionToolStripMenuItem, Me.KidsMivoBexWebsiteToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem, Me.KidsMivoBexWebsiteToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(42, 20)
         Me.HelpToolStripMenuItem.Text = "&Help"
         '
-        'AboutKidsMivoBexNFLEditionToolStripMenuItem
+        'AboutKidsMivoBexAdoptionEditionToolStripMenuItem
         '
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem.Name = "AboutKidsMivoBexNFLEditionToolStripMenuItem"
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem.Size = New System.Drawing.Size(267, 22)
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem.Text = "&About Kids MivoBex Adoption Edition"
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Name = "AboutKidsMivoBexAdoptionEditionToolStripMenuItem"
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Size = New System.Drawing.Size(267, 22)
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Text = "&About Kids MivoBex Adoption Edition"
         '
         'KidsMivoBexWebsiteToolStripMenuItem
         '
@@ -459,7 +459,7 @@ Partial Class frmDesktopShortcuts
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutKidsMivoBexNFLEditionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutKidsMivoBexAdoptionEditionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KidsMivoBexWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox

@@ -30,7 +30,7 @@ Partial Class frmStartMenuShortcuts
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.KidsMivoBexWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.btnOK = New System.Windows.Forms.Button
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
@@ -143,16 +143,16 @@ Partial Class frmStartMenuShortcuts
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutKidsMivoBexNFLEditionToolStripMenuItem, Me.KidsMivoBexWebsiteToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem, Me.KidsMivoBexWebsiteToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(42, 20)
         Me.HelpToolStripMenuItem.Text = "&Help"
         '
-        'AboutKidsMivoBexNFLEditionToolStripMenuItem
+        'AboutKidsMivoBexAdoptionEditionToolStripMenuItem
         '
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem.Name = "AboutKidsMivoBexNFLEditionToolStripMenuItem"
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem.Size = New System.Drawing.Size(267, 22)
-        Me.AboutKidsMivoBexNFLEditionToolStripMenuItem.Text = "&About Kids MivoBex Adoption Edition"
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Name = "AboutKidsMivoBexAdoptionEditionToolStripMenuItem"
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Size = New System.Drawing.Size(267, 22)
+        Me.AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Text = "&About Kids MivoBex Adoption Edition"
         '
         'KidsMivoBexWebsiteToolStripMenuItem
         '
@@ -462,7 +462,7 @@ Partial Class frmStartMenuShortcuts
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutKidsMivoBexNFLEditionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutKidsMivoBexAdoptionEditionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KidsMivoBexWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox

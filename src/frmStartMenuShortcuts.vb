@@ -62,7 +62,7 @@ Public Class frmStartMenuShortcuts
         End Try
     End Sub
 
-    Private Sub AboutKidsMivoBexNFLEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNFLEditionToolStripMenuItem.Click
+    Private Sub AboutKidsMivoBexAdoptionEditionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexAdoptionEditionToolStripMenuItem.Click
         ' Show opens the about box modeless, so this window stays usable while it is open.
         AboutBox1.Show()
     End Sub

@@ -38,7 +38,7 @@ Public Class ProgramTests
     <Test>
     Public Sub HelpAboutShowsNameAndVersionAndOKClosesIt()
         Dim main As Form1 = Start()
-        main.AboutKidsMivoBexNFLEditionToolStripMenuItem.PerformClick()
+        main.AboutKidsMivoBexAdoptionEditionToolStripMenuItem.PerformClick()
         Dim about As AboutBox1 = MyProject.Forms.AboutBox1
         Assert.That(about.Visible, [Is].True)
         Assert.That(about.lblProductName.Text, [Is].EqualTo("Kids MivoBex Adoption Edition"))
