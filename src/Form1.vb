@@ -11,12 +11,10 @@ Public Class Form1
     End Sub
 
     Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
-        Dim sProcess As String
-        sProcess = "C:\Program Files\Internet Explorer\IExplore.exe"
         ' The browser path is fixed; where no executable exists there, the default browser opens
         ' the address.
         Try
-            System.Diagnostics.Process.Start(sProcess, "http://www.product-site.example")
+            System.Diagnostics.Process.Start("C:\Program Files\Internet Explorer\IExplore.exe", "http://www.product-site.example")
         Catch ex As System.ComponentModel.Win32Exception
             System.Diagnostics.Process.Start("http://www.product-site.example")
         End Try

@@ -59,11 +59,9 @@ Public Class frmDesktopBackground
   End Sub
 
   Private Sub btn2baby_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    Dim strBMPFilePath As String
-    strBMPFilePath = "C:\share\Kids MivoBex Adoption Edition\Wallpaper\2baby.bmp"
     ' The API returns zero when it cannot load the file, and the result is not read. A missing
     ' bitmap gives the user no message.
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "C:\share\Kids MivoBex Adoption Edition\Wallpaper\2baby.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   ''' <summary>
@@ -72,144 +70,98 @@ Public Class frmDesktopBackground
   ''' matching file in that folder.
   ''' </summary>
   Private Sub btnAnneGeddes_pot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnneGeddes_pot.Click
-    Dim strBMPFilePath As String
     ' Windows paths are not case sensitive, so this lowercase path and the mixed-case one in
     ' btnpuppy_Click name the same folder.
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_pot.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_pot.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnAnneGeddes_pure2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnneGeddes_pure2.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_pure2.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_pure2.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnAnneGeddes_pure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnneGeddes_pure.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_pure.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_pure.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnAnneGeddes_snowbaby_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnneGeddes_snowbaby.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_snowbaby.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_snowbaby.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnAnneGeddes_Wallpaper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnneGeddes_Wallpaper.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_Wallpaper.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddes_Wallpaper.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnAnneGeddeswallpaper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnneGeddeswallpaper.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddeswallpaper.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\AnneGeddeswallpaper.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnasiangirl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnasiangirl.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\asiangirl.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\asiangirl.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnboys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnboys.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\boys.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\boys.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnchildrenplayingarmenia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnchildrenplayingarmenia.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\childrenplayingarmenia.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\childrenplayingarmenia.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btndalmations_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndalmations.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\dalmations.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\dalmations.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnelephants_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnelephants.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\elephants.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\elephants.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnflower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnflower.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\flower.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\flower.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnhand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhand.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\hand.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\hand.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnharpsealbaby_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnharpsealbaby.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\harpsealbaby.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\harpsealbaby.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnhug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhug.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\hug.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\hug.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnlaptop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlaptop.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\laptop.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\laptop.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnManBaby_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManBaby.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\ManBaby.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\ManBaby.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnmiminkoodannegeddes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmiminkoodannegeddes.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\miminkoodannegeddes.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\miminkoodannegeddes.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnpuppy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnpuppy.Click
-    Dim strBMPFilePath As String
     ' The mixed case here resolves to the same folder as the lowercase paths elsewhere.
-    strBMPFilePath = "C:\share\Kids MivoBex Adoption Edition\Wallpaper\puppy.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "C:\share\Kids MivoBex Adoption Edition\Wallpaper\puppy.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnsecretofmana_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsecretofmana.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\secretofmana.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\secretofmana.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnsylvestersonwallpaper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsylvestersonwallpaper.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\sylvestersonwallpaper.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\sylvestersonwallpaper.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnwings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnwings.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\wings.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\wings.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub btnyoungboysplaybrazil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnyoungboysplaybrazil.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\youngboysplaybrazil.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\youngboysplaybrazil.bmp", SPIF_UPDATEINIFILE)
   End Sub
 
   Private Sub frmDesktopBackground_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -221,8 +173,6 @@ Public Class frmDesktopBackground
   ''' top-left cell of the grid.
   ''' </summary>
   Private Sub btnshrek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnshrek.Click
-    Dim strBMPFilePath As String
-    strBMPFilePath = "c:\share\kids mivobex adoption edition\wallpaper\shrek.bmp"
-    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strBMPFilePath, SPIF_UPDATEINIFILE)
+    SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, "c:\share\kids mivobex adoption edition\wallpaper\shrek.bmp", SPIF_UPDATEINIFILE)
   End Sub
 End Class
