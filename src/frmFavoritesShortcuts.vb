@@ -8,11 +8,11 @@ Public Class frmFavoritesShortcuts
     ''' </summary>
     Public Sub CreateShortcut(ByVal Title As String, ByVal URL As String)
 
-        Dim StringPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Favorites)
+        Dim FavoritesPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Favorites)
         Dim sw As IO.StreamWriter
         ' CreateText replaces any existing file of the same name, so a second click on the same
         ' button rewrites the shortcut rather than adding another.
-        sw = IO.File.CreateText(StringPath & "\" & Title & ".url")
+        sw = IO.File.CreateText(FavoritesPath & "\" & Title & ".url")
         ' The section header and URL= key make this a file the shell opens as a link.
         sw.WriteLine("[InternetShortcut]")
         sw.WriteLine("URL=" & URL)
